@@ -92,7 +92,7 @@ Public Class Form1
         ' A read that returns no array leaves every field showing the previous tick's values.
         If (IsArray(obj1)) Then
             Dim value As [Single]
-            Dim fraction As [Short]
+            Dim fraction As Short
             Dim time As [String]
 
             value = BitConverter.ToSingle(DirectCast(obj1, [Byte]()), 0)
@@ -149,7 +149,7 @@ Public Class Form1
         obj2 = epsnetDriver.Read(0, 0, 36)
 
         If (IsArray(obj2)) Then
-            Dim digit As New [Short]()
+            Dim digit As New Short()
             digit = BitConverter.ToInt16(DirectCast(obj2, [Byte]()), 0)
 
             If digit = 0 Then
