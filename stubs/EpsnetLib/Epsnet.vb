@@ -1,9 +1,6 @@
 ' Stand-in for the vendor's EPSNET COM driver ("Elsaco.Driver.Epsnet.2") and the PLC behind it.
 ' There is no serial line: each station's memory area is a plain binary file in the working
 ' directory, epsnet-<station>-<area>.bin, byte n of the file being byte n of the area.
-Imports System.IO
-Imports System.Runtime.InteropServices
-
 <ProgId("Elsaco.Driver.Epsnet.2")>
 Public Class Epsnet
     Private connection As String
