@@ -43,8 +43,9 @@ Public Class Form1Tests
         Return Find(Of TextBox)("venkTeplota").Text <> ""
     End Function
 
-    Private Shared Function Ints(ByVal area As Integer, ByVal offset As Integer) As Integer()
-        Dim memory As Byte() = File.ReadAllBytes("epsnet-1-" & area & ".bin")
+    ' The three Integers that a radio button wrote to station 1, area 0, from offset.
+    Private Shared Function Ints(ByVal offset As Integer) As Integer()
+        Dim memory As Byte() = File.ReadAllBytes("epsnet-1-0.bin")
         Return {BitConverter.ToInt32(memory, offset), BitConverter.ToInt32(memory, offset + 4), BitConverter.ToInt32(memory, offset + 8)}
     End Function
 
@@ -142,11 +143,11 @@ Public Class Form1Tests
         Connect("1")
 
         Find(Of RadioButton)("cerpAut").PerformClick()
-        Assert.Equal({1, 0, 0}, Ints(0, 76))
+        Assert.Equal({1, 0, 0}, Ints(76))
         Find(Of RadioButton)("cerpManOn").PerformClick()
-        Assert.Equal({0, 1, 0}, Ints(0, 76))
+        Assert.Equal({0, 1, 0}, Ints(76))
         Find(Of RadioButton)("cerpManOff").PerformClick()
-        Assert.Equal({0, 0, 0}, Ints(0, 76))
+        Assert.Equal({0, 0, 0}, Ints(76))
     End Sub
 
     <Fact>
@@ -154,8 +155,8 @@ Public Class Form1Tests
         Connect("1")
 
         Find(Of RadioButton)("utlumOn").PerformClick()
-        Assert.Equal({1, 0, 0}, Ints(0, 84))
+        Assert.Equal({1, 0, 0}, Ints(84))
         Find(Of RadioButton)("utlumOff").PerformClick()
-        Assert.Equal({0, 1, 0}, Ints(0, 84))
+        Assert.Equal({0, 1, 0}, Ints(84))
     End Sub
 End Class
