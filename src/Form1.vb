@@ -53,32 +53,32 @@ Public Class Form1
         ' on is {0,1,0}, and manual off is all zeros.
         Dim state As Integer() = New Integer(2) {1, 0, 0}
 
-        epsnetDriver.Write(0, 76, state)
+        If cerpAut.Checked Then epsnetDriver.Write(0, 76, state)
     End Sub
 
     Private Sub cerpManOn_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles cerpManOn.CheckedChanged
         Dim state As Integer() = New Integer(2) {0, 1, 0}
 
-        epsnetDriver.Write(0, 76, state)
+        If cerpManOn.Checked Then epsnetDriver.Write(0, 76, state)
     End Sub
 
     Private Sub cerpManOff_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles cerpManOff.CheckedChanged
         Dim state As Integer() = New Integer(2) {0, 0, 0}
 
-        epsnetDriver.Write(0, 76, state)
+        If cerpManOff.Checked Then epsnetDriver.Write(0, 76, state)
     End Sub
 
     Private Sub utlumOn_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles utlumOn.CheckedChanged
         Dim state As Integer() = New Integer(2) {1, 0, 0}
 
         ' Setback on is {1,0,0}, and setback off writes {0,1,0} to the same offset 84.
-        epsnetDriver.Write(0, 84, state)
+        If utlumOn.Checked Then epsnetDriver.Write(0, 84, state)
     End Sub
 
     Private Sub utlumOff_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles utlumOff.CheckedChanged
         Dim state As Integer() = New Integer(2) {0, 1, 0}
 
-        epsnetDriver.Write(0, 84, state)
+        If utlumOff.Checked Then epsnetDriver.Write(0, 84, state)
     End Sub
 
     Private Sub timer1_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles timer1.Tick

@@ -144,7 +144,13 @@ Public Class Form1Tests
 
         Find(Of RadioButton)("cerpAut").PerformClick()
         Assert.Equal({1, 0, 0}, Ints(76))
+        ' Switching to another mode writes the new mode alone: the option being unchecked writes
+        ' nothing, which shows as no area file while its handler runs.
+        File.Delete("epsnet-1-0.bin")
+        Dim writtenOnUncheck As Boolean
+        AddHandler Find(Of RadioButton)("cerpAut").CheckedChanged, Sub() writtenOnUncheck = File.Exists("epsnet-1-0.bin")
         Find(Of RadioButton)("cerpManOn").PerformClick()
+        Assert.False(writtenOnUncheck)
         Assert.Equal({0, 1, 0}, Ints(76))
         Find(Of RadioButton)("cerpManOff").PerformClick()
         Assert.Equal({0, 0, 0}, Ints(76))
@@ -156,7 +162,11 @@ Public Class Form1Tests
 
         Find(Of RadioButton)("utlumOn").PerformClick()
         Assert.Equal({1, 0, 0}, Ints(84))
+        File.Delete("epsnet-1-0.bin")
+        Dim writtenOnUncheck As Boolean
+        AddHandler Find(Of RadioButton)("utlumOn").CheckedChanged, Sub() writtenOnUncheck = File.Exists("epsnet-1-0.bin")
         Find(Of RadioButton)("utlumOff").PerformClick()
+        Assert.False(writtenOnUncheck)
         Assert.Equal({0, 1, 0}, Ints(84))
     End Sub
 End Class
