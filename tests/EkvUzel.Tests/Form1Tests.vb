@@ -49,6 +49,16 @@ Public Class Form1Tests
         Return {BitConverter.ToInt32(memory, offset), BitConverter.ToInt32(memory, offset + 4), BitConverter.ToInt32(memory, offset + 8)}
     End Function
 
+    ' Clears area 0, then clicks the option named next while checked is checked, and tells whether
+    ' the handler of the option being unchecked wrote to the station.
+    Private Function UncheckingWrites(ByVal checked As String, ByVal [next] As String) As Boolean
+        File.Delete("epsnet-1-0.bin")
+        Dim written As Boolean
+        AddHandler Find(Of RadioButton)(checked).CheckedChanged, Sub() written = File.Exists("epsnet-1-0.bin")
+        Find(Of RadioButton)([next]).PerformClick()
+        Return written
+    End Function
+
     <Fact>
     Public Sub StartOpensTheWindowWithWritesDisabled()
         Assert.Equal("EkvUzel (VB)", form.Text)
@@ -144,13 +154,7 @@ Public Class Form1Tests
 
         Find(Of RadioButton)("cerpAut").PerformClick()
         Assert.Equal({1, 0, 0}, Ints(76))
-        ' Switching to another mode writes the new mode alone: the option being unchecked writes
-        ' nothing, which shows as no area file while its handler runs.
-        File.Delete("epsnet-1-0.bin")
-        Dim writtenOnUncheck As Boolean
-        AddHandler Find(Of RadioButton)("cerpAut").CheckedChanged, Sub() writtenOnUncheck = File.Exists("epsnet-1-0.bin")
-        Find(Of RadioButton)("cerpManOn").PerformClick()
-        Assert.False(writtenOnUncheck)
+        Assert.False(UncheckingWrites("cerpAut", "cerpManOn"))
         Assert.Equal({0, 1, 0}, Ints(76))
         Find(Of RadioButton)("cerpManOff").PerformClick()
         Assert.Equal({0, 0, 0}, Ints(76))
@@ -162,11 +166,7 @@ Public Class Form1Tests
 
         Find(Of RadioButton)("utlumOn").PerformClick()
         Assert.Equal({1, 0, 0}, Ints(84))
-        File.Delete("epsnet-1-0.bin")
-        Dim writtenOnUncheck As Boolean
-        AddHandler Find(Of RadioButton)("utlumOn").CheckedChanged, Sub() writtenOnUncheck = File.Exists("epsnet-1-0.bin")
-        Find(Of RadioButton)("utlumOff").PerformClick()
-        Assert.False(writtenOnUncheck)
+        Assert.False(UncheckingWrites("utlumOn", "utlumOff"))
         Assert.Equal({0, 1, 0}, Ints(84))
     End Sub
 End Class
