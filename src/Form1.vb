@@ -82,41 +82,41 @@ Public Class Form1
     End Sub
 
     Private Sub timer1_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles timer1.Tick
-        Dim obj1 As New [Object]()
-        Dim obj2 As New [Object]()
+        Dim obj1 As Object
+        Dim obj2 As Object
 
         ' Reads 44 bytes, which is eleven 4-byte floats at offsets 0 to 40. Each BitConverter
         ' offset below must stay a multiple of 4 inside that range.
         obj1 = epsnetDriver.Read(1, 0, 44)
 
         ' A read that returns no array leaves every field showing the previous tick's values.
-        If (IsArray(obj1)) Then
-            Dim value As [Single]
+        If IsArray(obj1) Then
+            Dim value As Single
             Dim fraction As Short
-            Dim time As [String]
+            Dim time As String
 
-            value = BitConverter.ToSingle(DirectCast(obj1, [Byte]()), 0)
+            value = BitConverter.ToSingle(DirectCast(obj1, Byte()), 0)
             venkTeplota.Text = value.ToString("F02")
 
-            value = BitConverter.ToSingle(DirectCast(obj1, [Byte]()), 4)
+            value = BitConverter.ToSingle(DirectCast(obj1, Byte()), 4)
             pozTUV.Text = value.ToString("F02")
 
-            value = BitConverter.ToSingle(DirectCast(obj1, [Byte]()), 8)
+            value = BitConverter.ToSingle(DirectCast(obj1, Byte()), 8)
             TUV.Text = value.ToString("F02")
 
-            value = BitConverter.ToSingle(DirectCast(obj1, [Byte]()), 12)
+            value = BitConverter.ToSingle(DirectCast(obj1, Byte()), 12)
             RVa.Text = value.ToString("F02")
 
-            value = BitConverter.ToSingle(DirectCast(obj1, [Byte]()), 16)
+            value = BitConverter.ToSingle(DirectCast(obj1, Byte()), 16)
             utlum.Text = value.ToString("F02")
 
-            value = BitConverter.ToSingle(DirectCast(obj1, [Byte]()), 20)
+            value = BitConverter.ToSingle(DirectCast(obj1, Byte()), 20)
             posuv.Text = value.ToString("F02")
 
-            value = BitConverter.ToSingle(DirectCast(obj1, [Byte]()), 24)
+            value = BitConverter.ToSingle(DirectCast(obj1, Byte()), 24)
             sklon.Text = value.ToString("F02")
 
-            value = BitConverter.ToSingle(DirectCast(obj1, [Byte]()), 28)
+            value = BitConverter.ToSingle(DirectCast(obj1, Byte()), 28)
             ' Offset 28 holds the time as hours.minutes in one float. For example, 14.35 gives
             ' 1435, and integer division by 100 gives 14 hours.
             fraction = Convert.ToInt16(value * 100.0)
@@ -126,19 +126,19 @@ Public Class Form1
             fraction = Convert.ToInt16((value - fraction) * 100.0)
             time += fraction.ToString("D2") + ":"
             ' Seconds are stored as a separate whole-number float at offset 36.
-            value = BitConverter.ToSingle(DirectCast(obj1, [Byte]()), 36)
+            value = BitConverter.ToSingle(DirectCast(obj1, Byte()), 36)
             fraction = Convert.ToInt16(value)
             time += fraction.ToString("D2")
             textBox13.Text = time
             ' The date uses the same packing: day.month at offset 32 and the year at offset 40,
             ' padded to four digits.
-            value = BitConverter.ToSingle(DirectCast(obj1, [Byte]()), 32)
+            value = BitConverter.ToSingle(DirectCast(obj1, Byte()), 32)
             fraction = Convert.ToInt16(value * 100.0)
             fraction = fraction / 100
             time = fraction.ToString() + "."
             fraction = Convert.ToInt16((value - fraction) * 100.0)
             time += fraction.ToString() + "."
-            value = BitConverter.ToSingle(DirectCast(obj1, [Byte]()), 40)
+            value = BitConverter.ToSingle(DirectCast(obj1, Byte()), 40)
             fraction = Convert.ToInt16(value)
             time += fraction.ToString("D4")
             textBox14.Text = time
@@ -148,9 +148,9 @@ Public Class Form1
         ' nonzero value lights the bulb.
         obj2 = epsnetDriver.Read(0, 0, 36)
 
-        If (IsArray(obj2)) Then
-            Dim digit As New Short()
-            digit = BitConverter.ToInt16(DirectCast(obj2, [Byte]()), 0)
+        If IsArray(obj2) Then
+            Dim digit As Short
+            digit = BitConverter.ToInt16(DirectCast(obj2, Byte()), 0)
 
             If digit = 0 Then
                 T1.Image = My.Resources.lightbulboff
@@ -158,7 +158,7 @@ Public Class Form1
                 T1.Image = My.Resources.lightbulbon
             End If
 
-            digit = BitConverter.ToInt16(DirectCast(obj2, [Byte]()), 4)
+            digit = BitConverter.ToInt16(DirectCast(obj2, Byte()), 4)
 
             If digit = 0 Then
                 S1.Image = My.Resources.lightbulboff
@@ -166,7 +166,7 @@ Public Class Form1
                 S1.Image = My.Resources.lightbulbon
             End If
 
-            digit = BitConverter.ToInt16(DirectCast(obj2, [Byte]()), 8)
+            digit = BitConverter.ToInt16(DirectCast(obj2, Byte()), 8)
 
             If digit = 0 Then
                 M1.Image = My.Resources.lightbulboff
@@ -174,7 +174,7 @@ Public Class Form1
                 M1.Image = My.Resources.lightbulbon
             End If
 
-            digit = BitConverter.ToInt16(DirectCast(obj2, [Byte]()), 12)
+            digit = BitConverter.ToInt16(DirectCast(obj2, Byte()), 12)
 
             If digit = 0 Then
                 RVbMin.Image = My.Resources.lightbulboff
@@ -182,7 +182,7 @@ Public Class Form1
                 RVbMin.Image = My.Resources.lightbulbon
             End If
 
-            digit = BitConverter.ToInt16(DirectCast(obj2, [Byte]()), 16)
+            digit = BitConverter.ToInt16(DirectCast(obj2, Byte()), 16)
 
             If digit = 0 Then
                 RVbPlus.Image = My.Resources.lightbulboff
@@ -190,7 +190,7 @@ Public Class Form1
                 RVbPlus.Image = My.Resources.lightbulbon
             End If
 
-            digit = BitConverter.ToInt16(DirectCast(obj2, [Byte]()), 20)
+            digit = BitConverter.ToInt16(DirectCast(obj2, Byte()), 20)
 
             If digit = 0 Then
                 errorVal.Image = My.Resources.lightbulboff
@@ -198,7 +198,7 @@ Public Class Form1
                 errorVal.Image = My.Resources.lightbulbon
             End If
 
-            digit = BitConverter.ToInt16(DirectCast(obj2, [Byte]()), 24)
+            digit = BitConverter.ToInt16(DirectCast(obj2, Byte()), 24)
 
             If digit = 0 Then
                 UT90.Image = My.Resources.lightbulboff
@@ -206,7 +206,7 @@ Public Class Form1
                 UT90.Image = My.Resources.lightbulbon
             End If
 
-            digit = BitConverter.ToInt16(DirectCast(obj2, [Byte]()), 28)
+            digit = BitConverter.ToInt16(DirectCast(obj2, Byte()), 28)
 
             If digit = 0 Then
                 UT95.Image = My.Resources.lightbulboff
@@ -214,7 +214,7 @@ Public Class Form1
                 UT95.Image = My.Resources.lightbulbon
             End If
 
-            digit = BitConverter.ToInt16(DirectCast(obj2, [Byte]()), 32)
+            digit = BitConverter.ToInt16(DirectCast(obj2, Byte()), 32)
 
             If digit = 0 Then
                 zavriHU.Image = My.Resources.lightbulboff
