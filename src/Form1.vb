@@ -36,16 +36,16 @@ Public Class Form1
 
         ' Parsing uses the current culture. The designer defaults such as "20,0" use a decimal
         ' comma, and bad text throws FormatException before any write.
-        Dim var As Single = Convert.ToSingle(posuvNew.Text)
+        Dim setpoint As Single = Convert.ToSingle(posuvNew.Text)
 
-        epsnetDriver.Write(1, 68, var)
+        epsnetDriver.Write(1, 68, setpoint)
     End Sub
 
 
     Private Sub sklonSet_Click(ByVal sender As Object, ByVal e As EventArgs) Handles sklonSet.Click
-        Dim var As Single = Convert.ToSingle(sklonNew.Text)
+        Dim setpoint As Single = Convert.ToSingle(sklonNew.Text)
 
-        epsnetDriver.Write(1, 72, var)
+        epsnetDriver.Write(1, 72, setpoint)
     End Sub
 
     Private Sub cerpAut_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles cerpAut.CheckedChanged
@@ -82,141 +82,141 @@ Public Class Form1
     End Sub
 
     Private Sub timer1_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles timer1.Tick
-        Dim obj1 As Object
-        Dim obj2 As Object
+        Dim floats As Object
+        Dim flags As Object
 
         ' Reads 44 bytes, which is eleven 4-byte floats at offsets 0 to 40. Each BitConverter
         ' offset below must stay a multiple of 4 inside that range.
-        obj1 = epsnetDriver.Read(1, 0, 44)
+        floats = epsnetDriver.Read(1, 0, 44)
 
         ' A read that returns no array leaves every field showing the previous tick's values.
-        If IsArray(obj1) Then
+        If IsArray(floats) Then
             Dim value As Single
-            Dim fraction As Short
+            Dim part As Short
             Dim time As String
 
-            value = BitConverter.ToSingle(DirectCast(obj1, Byte()), 0)
+            value = BitConverter.ToSingle(DirectCast(floats, Byte()), 0)
             venkTeplota.Text = value.ToString("F02")
 
-            value = BitConverter.ToSingle(DirectCast(obj1, Byte()), 4)
+            value = BitConverter.ToSingle(DirectCast(floats, Byte()), 4)
             pozTUV.Text = value.ToString("F02")
 
-            value = BitConverter.ToSingle(DirectCast(obj1, Byte()), 8)
+            value = BitConverter.ToSingle(DirectCast(floats, Byte()), 8)
             TUV.Text = value.ToString("F02")
 
-            value = BitConverter.ToSingle(DirectCast(obj1, Byte()), 12)
+            value = BitConverter.ToSingle(DirectCast(floats, Byte()), 12)
             RVa.Text = value.ToString("F02")
 
-            value = BitConverter.ToSingle(DirectCast(obj1, Byte()), 16)
+            value = BitConverter.ToSingle(DirectCast(floats, Byte()), 16)
             utlum.Text = value.ToString("F02")
 
-            value = BitConverter.ToSingle(DirectCast(obj1, Byte()), 20)
+            value = BitConverter.ToSingle(DirectCast(floats, Byte()), 20)
             posuv.Text = value.ToString("F02")
 
-            value = BitConverter.ToSingle(DirectCast(obj1, Byte()), 24)
+            value = BitConverter.ToSingle(DirectCast(floats, Byte()), 24)
             sklon.Text = value.ToString("F02")
 
-            value = BitConverter.ToSingle(DirectCast(obj1, Byte()), 28)
+            value = BitConverter.ToSingle(DirectCast(floats, Byte()), 28)
             ' Offset 28 holds the time as hours.minutes in one float. For example, 14.35 gives
             ' 1435, and integer division by 100 gives 14 hours.
-            fraction = Convert.ToInt16(value * 100.0)
-            fraction = fraction \ 100
-            time = fraction.ToString("D2") + ":"
-            ' The minutes are the fraction scaled back to an integer: (14.35 - 14) * 100 = 35.
-            fraction = Convert.ToInt16((value - fraction) * 100.0)
-            time += fraction.ToString("D2") + ":"
+            part = Convert.ToInt16(value * 100.0)
+            part = part \ 100
+            time = part.ToString("D2") + ":"
+            ' The minutes are the fractional part scaled back to an integer: (14.35 - 14) * 100 = 35.
+            part = Convert.ToInt16((value - part) * 100.0)
+            time += part.ToString("D2") + ":"
             ' Seconds are stored as a separate whole-number float at offset 36.
-            value = BitConverter.ToSingle(DirectCast(obj1, Byte()), 36)
-            fraction = Convert.ToInt16(value)
-            time += fraction.ToString("D2")
+            value = BitConverter.ToSingle(DirectCast(floats, Byte()), 36)
+            part = Convert.ToInt16(value)
+            time += part.ToString("D2")
             textBox13.Text = time
             ' The date uses the same packing: day.month at offset 32 and the year at offset 40,
             ' padded to four digits.
-            value = BitConverter.ToSingle(DirectCast(obj1, Byte()), 32)
-            fraction = Convert.ToInt16(value * 100.0)
-            fraction = fraction / 100
-            time = fraction.ToString() + "."
-            fraction = Convert.ToInt16((value - fraction) * 100.0)
-            time += fraction.ToString() + "."
-            value = BitConverter.ToSingle(DirectCast(obj1, Byte()), 40)
-            fraction = Convert.ToInt16(value)
-            time += fraction.ToString("D4")
+            value = BitConverter.ToSingle(DirectCast(floats, Byte()), 32)
+            part = Convert.ToInt16(value * 100.0)
+            part = part / 100
+            time = part.ToString() + "."
+            part = Convert.ToInt16((value - part) * 100.0)
+            time += part.ToString() + "."
+            value = BitConverter.ToSingle(DirectCast(floats, Byte()), 40)
+            part = Convert.ToInt16(value)
+            time += part.ToString("D4")
             textBox14.Text = time
         End If
 
         ' Reads nine 4-byte slots. Only the low two bytes of each slot are read as a flag, and any
         ' nonzero value lights the bulb.
-        obj2 = epsnetDriver.Read(0, 0, 36)
+        flags = epsnetDriver.Read(0, 0, 36)
 
-        If IsArray(obj2) Then
-            Dim digit As Short
-            digit = BitConverter.ToInt16(DirectCast(obj2, Byte()), 0)
+        If IsArray(flags) Then
+            Dim flag As Short
+            flag = BitConverter.ToInt16(DirectCast(flags, Byte()), 0)
 
-            If digit = 0 Then
+            If flag = 0 Then
                 T1.Image = My.Resources.lightbulboff
             Else
                 T1.Image = My.Resources.lightbulbon
             End If
 
-            digit = BitConverter.ToInt16(DirectCast(obj2, Byte()), 4)
+            flag = BitConverter.ToInt16(DirectCast(flags, Byte()), 4)
 
-            If digit = 0 Then
+            If flag = 0 Then
                 S1.Image = My.Resources.lightbulboff
             Else
                 S1.Image = My.Resources.lightbulbon
             End If
 
-            digit = BitConverter.ToInt16(DirectCast(obj2, Byte()), 8)
+            flag = BitConverter.ToInt16(DirectCast(flags, Byte()), 8)
 
-            If digit = 0 Then
+            If flag = 0 Then
                 M1.Image = My.Resources.lightbulboff
             Else
                 M1.Image = My.Resources.lightbulbon
             End If
 
-            digit = BitConverter.ToInt16(DirectCast(obj2, Byte()), 12)
+            flag = BitConverter.ToInt16(DirectCast(flags, Byte()), 12)
 
-            If digit = 0 Then
+            If flag = 0 Then
                 RVbMin.Image = My.Resources.lightbulboff
             Else
                 RVbMin.Image = My.Resources.lightbulbon
             End If
 
-            digit = BitConverter.ToInt16(DirectCast(obj2, Byte()), 16)
+            flag = BitConverter.ToInt16(DirectCast(flags, Byte()), 16)
 
-            If digit = 0 Then
+            If flag = 0 Then
                 RVbPlus.Image = My.Resources.lightbulboff
             Else
                 RVbPlus.Image = My.Resources.lightbulbon
             End If
 
-            digit = BitConverter.ToInt16(DirectCast(obj2, Byte()), 20)
+            flag = BitConverter.ToInt16(DirectCast(flags, Byte()), 20)
 
-            If digit = 0 Then
+            If flag = 0 Then
                 errorVal.Image = My.Resources.lightbulboff
             Else
                 errorVal.Image = My.Resources.lightbulbon
             End If
 
-            digit = BitConverter.ToInt16(DirectCast(obj2, Byte()), 24)
+            flag = BitConverter.ToInt16(DirectCast(flags, Byte()), 24)
 
-            If digit = 0 Then
+            If flag = 0 Then
                 UT90.Image = My.Resources.lightbulboff
             Else
                 UT90.Image = My.Resources.lightbulbon
             End If
 
-            digit = BitConverter.ToInt16(DirectCast(obj2, Byte()), 28)
+            flag = BitConverter.ToInt16(DirectCast(flags, Byte()), 28)
 
-            If digit = 0 Then
+            If flag = 0 Then
                 UT95.Image = My.Resources.lightbulboff
             Else
                 UT95.Image = My.Resources.lightbulbon
             End If
 
-            digit = BitConverter.ToInt16(DirectCast(obj2, Byte()), 32)
+            flag = BitConverter.ToInt16(DirectCast(flags, Byte()), 32)
 
-            If digit = 0 Then
+            If flag = 0 Then
                 zavriHU.Image = My.Resources.lightbulboff
             Else
                 zavriHU.Image = My.Resources.lightbulbon
@@ -225,9 +225,9 @@ Public Class Form1
     End Sub
 
     Private Sub utlumSet_Click(ByVal sender As Object, ByVal e As EventArgs) Handles utlumSet.Click
-        Dim var As Single = Convert.ToSingle(utlumNew.Text)
+        Dim setpoint As Single = Convert.ToSingle(utlumNew.Text)
 
-        epsnetDriver.Write(1, 64, var)
+        epsnetDriver.Write(1, 64, setpoint)
     End Sub
 
 End Class
